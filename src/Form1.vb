@@ -47,9 +47,9 @@ Public Class Form1
         If FileDir.Text = "Select Folder to Save" Then
             MessageBox.Show("Please Choose a Location to Save the Files!")
         Else
-            ' The trailing backslash is required because frame names are appended directly.
-            ' Example: C:\Rec\20240101120000\0.jpg.
-            DirectoryA = FileDir.Text + DateTime.Now.ToString("yyyyMMddHHmmss") + "\"
+            ' The trailing separator is required because frame names are appended directly.
+            ' Example: /home/me/Rec/20240101120000/0.jpg.
+            DirectoryA = FileDir.Text + DateTime.Now.ToString("yyyyMMddHHmmss") + System.IO.Path.DirectorySeparatorChar
             If System.IO.Directory.Exists(DirectoryA) = False Then
                 System.IO.Directory.CreateDirectory(DirectoryA)
             End If
@@ -90,7 +90,7 @@ Public Class Form1
 
     Private Sub FileLocation_Click(sender As System.Object, e As System.EventArgs) Handles FileLocation.Click
         FolderBrowserDialog1.ShowDialog()
-        FileDir.Text = FolderBrowserDialog1.SelectedPath + "\"
+        FileDir.Text = FolderBrowserDialog1.SelectedPath + System.IO.Path.DirectorySeparatorChar
     End Sub
 
     Private Sub StpR_Click(sender As System.Object, e As System.EventArgs) Handles StpR.Click
@@ -118,8 +118,8 @@ Public Class Form1
             RecScreen.Interval = 4000
             PlayVideo.Interval = 4000
         ElseIf ComboBox1.Text = "1 Frame Per Mintue" Then
-            RecScreen.Interval = 10000
-            PlayVideo.Interval = 10000
+            RecScreen.Interval = 60000
+            PlayVideo.Interval = 60000
         End If
     End Sub
 
@@ -132,7 +132,7 @@ Public Class Form1
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
         FolderBrowserDialog2.ShowDialog()
-        TextBox1.Text = FolderBrowserDialog2.SelectedPath + "\"
+        TextBox1.Text = FolderBrowserDialog2.SelectedPath + System.IO.Path.DirectorySeparatorChar
     End Sub
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
