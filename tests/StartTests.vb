@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 Public Class StartTests
 
     ' Runs the start as My.Application does: splash screen first, then the main form.

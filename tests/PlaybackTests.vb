@@ -1,0 +1,82 @@
+Public Class PlaybackTests
+
+    ' A folder of frames 0.jpg, 1.jpg, ... in the given colours, saved as Record saves them.
+    Private Shared Function FramesIn(ParamArray Colours As Color()) As String
+        Dim Folder As String = NewFolder()
+        For Frame As Integer = 0 To Colours.Length - 1
+            Using Picture As New Bitmap(4, 4)
+                Using Paint As Graphics = Graphics.FromImage(Picture)
+                    Paint.Clear(Colours(Frame))
+                End Using
+                Picture.Save(Folder & Frame & ".jpg")
+            End Using
+        Next
+        Return Folder
+    End Function
+
+    Private Shared Function Playing(Main As Form1) As Form1
+        Main.Show()
+        Main.ComboBox1.SelectedIndex = 1
+        Main.TabControl1.SelectedTab = Main.TabPage2
+        Return Main
+    End Function
+
+    <Fact>
+    Public Sub PlayVideoShowsEachFrameInTurnThenStops()
+        Dim Folder As String = FramesIn(Color.Red, Color.Lime, Color.Blue)
+        Dim Shown As New List(Of Integer)
+        Using Main As Form1 = Playing(New Form1())
+            Main.TextBox1.Text = Folder
+            Dim Screen As PictureBox = Global.CalsaRa.My.MyProject.Forms.VideoScreen.VideoScreenRec
+            Dim Seen As Image = Nothing
+            Assert.Equal(1, DialogsClosedDuring(
+                Sub()
+                    Main.Ply.PerformClick()
+                    Assert.True(Global.CalsaRa.My.MyProject.Forms.VideoScreen.Visible)
+                    WaitFor(Function()
+                                If Screen.Image IsNot Nothing AndAlso Screen.Image IsNot Seen Then
+                                    Seen = Screen.Image
+                                    Shown.Add(CType(Seen, Bitmap).GetPixel(0, 0).ToArgb())
+                                End If
+                                Return Not Main.PlayVideo.Enabled
+                            End Function)
+                End Sub))
+            Main.StpV.PerformClick()
+        End Using
+        Assert.Equal({Color.Red.ToArgb(), Color.Lime.ToArgb(), Color.Blue.ToArgb()}, Shown)
+        Directory.Delete(Folder, True)
+    End Sub
+
+    <Fact>
+    Public Sub PlayVideoIsRefusedWhileRecording()
+        Dim Folder As String = NewFolder()
+        Using Main As New Form1()
+            Main.Show()
+            Main.FileDir.Text = Folder
+            Main.TextBox1.Text = Folder
+            Main.Rec.PerformClick()
+            Main.TabControl1.SelectedTab = Main.TabPage2
+            Assert.Equal(1, DialogsClosedDuring(AddressOf Main.Ply.PerformClick))
+            Assert.False(Main.PlayVideo.Enabled)
+            Assert.False(Global.CalsaRa.My.MyProject.Forms.VideoScreen.Visible)
+        End Using
+        Directory.Delete(Folder, True)
+    End Sub
+
+    <Fact>
+    Public Sub StopVideoHidesTheScreenAndStopsPlayback()
+        Dim Folder As String = FramesIn(Color.Red, Color.Lime, Color.Blue)
+        Using Main As Form1 = Playing(New Form1())
+            Main.TextBox1.Text = Folder
+            Main.Ply.PerformClick()
+            Assert.True(WaitFor(Function() Main.FileNum.Text = "1"))
+            Main.StpV.PerformClick()
+            Assert.False(Global.CalsaRa.My.MyProject.Forms.VideoScreen.Visible)
+            Assert.False(Main.PlayVideo.Enabled)
+            WaitFor(Function() False, 0.3)
+            Assert.Equal("1", Main.FileNum.Text)
+        End Using
+        Directory.Delete(Folder, True)
+    End Sub
+
+End Class
