@@ -1,5 +1,12 @@
 Public Class PlaybackTests
 
+    ' The program's own VideoScreen, the default instance that Form1 shows.
+    Private Shared ReadOnly Property Screen As VideoScreen
+        Get
+            Return Global.CalsaRa.My.MyProject.Forms.VideoScreen
+        End Get
+    End Property
+
     ' A folder of frames 0.jpg, 1.jpg, ... in the given colours, saved as Record saves them.
     Private Shared Function FramesIn(ParamArray Colours As Color()) As String
         Dim Folder As String = NewFolder()
@@ -27,15 +34,14 @@ Public Class PlaybackTests
         Dim Shown As New List(Of Integer)
         Using Main As Form1 = Playing(New Form1())
             Main.TextBox1.Text = Folder
-            Dim Screen As PictureBox = Global.CalsaRa.My.MyProject.Forms.VideoScreen.VideoScreenRec
             Dim Seen As Image = Nothing
             Assert.Equal(1, DialogsClosedDuring(
                 Sub()
                     Main.Ply.PerformClick()
-                    Assert.True(Global.CalsaRa.My.MyProject.Forms.VideoScreen.Visible)
+                    Assert.True(Screen.Visible)
                     WaitFor(Function()
-                                If Screen.Image IsNot Nothing AndAlso Screen.Image IsNot Seen Then
-                                    Seen = Screen.Image
+                                If Screen.VideoScreenRec.Image IsNot Nothing AndAlso Screen.VideoScreenRec.Image IsNot Seen Then
+                                    Seen = Screen.VideoScreenRec.Image
                                     Shown.Add(CType(Seen, Bitmap).GetPixel(0, 0).ToArgb())
                                 End If
                                 Return Not Main.PlayVideo.Enabled
@@ -58,7 +64,7 @@ Public Class PlaybackTests
             Main.TabControl1.SelectedTab = Main.TabPage2
             Assert.Equal(1, DialogsClosedDuring(AddressOf Main.Ply.PerformClick))
             Assert.False(Main.PlayVideo.Enabled)
-            Assert.False(Global.CalsaRa.My.MyProject.Forms.VideoScreen.Visible)
+            Assert.False(Screen.Visible)
         End Using
         Directory.Delete(Folder, True)
     End Sub
@@ -71,7 +77,7 @@ Public Class PlaybackTests
             Main.Ply.PerformClick()
             Assert.True(WaitFor(Function() Main.FileNum.Text = "1"))
             Main.StpV.PerformClick()
-            Assert.False(Global.CalsaRa.My.MyProject.Forms.VideoScreen.Visible)
+            Assert.False(Screen.Visible)
             Assert.False(Main.PlayVideo.Enabled)
             WaitFor(Function() False, 0.3)
             Assert.Equal("1", Main.FileNum.Text)
