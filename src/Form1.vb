@@ -21,13 +21,15 @@ Public Class Form1
         ' start at 0.jpg. Non-numeric text in FileNum throws here.
         FileNum.Text = FileNum.Text + 1
         ScreenBit.Save(DirectoryA & FilePath & FileType)
+        ScreenView.Dispose()
+        ScreenBit.Dispose()
 
     End Sub
 
     Private Sub PlayVideo_Tick(sender As System.Object, e As System.EventArgs) Handles PlayVideo.Tick
         Dim PlayPath As String = TextBox1.Text
-        ' Playback shares the FileNum counter with recording, which is why Ply refuses to start
-        ' while RecScreen is enabled.
+        ' Playback shares the FileNum counter with recording, which is why Ply and Rec each refuse
+        ' to start while the other timer is enabled.
         Dim PlayFile As String = FileNum.Text
         Dim PlayType As String = ".jpg"
 
@@ -43,6 +45,11 @@ Public Class Form1
     End Sub
 
     Private Sub Rec_Click(sender As System.Object, e As System.EventArgs) Handles Rec.Click
+
+        If PlayVideo.Enabled = True Then
+            MessageBox.Show("Stop Video And Try Again")
+            Exit Sub
+        End If
 
         If FileDir.Text = "Select Folder to Save" Then
             MessageBox.Show("Please Choose a Location to Save the Files!")
@@ -149,17 +156,20 @@ Public Class Form1
         If FileDir.Text = "Select Folder to Save" Then
             MessageBox.Show("Please Choose a Location to Save the Files!")
         Else
-            DirectoryA = FileDir.Text
+            Dim SnapDirectory As String = FileDir.Text
             ' Snapshots taken within the same second get the same name.
             Dim FilePath As String = DateTime.Now.ToString("yyyyMMddHHmmss")
             Dim FileType As String = ".jpg"
 
-            FileNum.Text = FileNum.Text + 1
-            ScreenBit.Save(DirectoryA & FilePath & FileType)
+            ' Recording and playback number their frames with FileNum; a snapshot counts only while neither runs.
+            If RecScreen.Enabled = False And PlayVideo.Enabled = False Then FileNum.Text = FileNum.Text + 1
+            ScreenBit.Save(SnapDirectory & FilePath & FileType)
             MessageBox.Show("Captured Image!")
 
 
         End If
+        ScreenView.Dispose()
+        ScreenBit.Dispose()
 
 
     End Sub

@@ -54,8 +54,8 @@ Public Class PlaybackTests
     End Sub
 
     <Fact>
-    Public Sub PlayVideoIsRefusedWhileRecording()
-        Dim Folder As String = NewFolder()
+    Public Sub PlayVideoAndRecordEachRefuseToStartWhileTheOtherRuns()
+        Dim Folder As String = FramesIn(Color.Red, Color.Lime, Color.Blue)
         Using Main As New Form1()
             Main.Show()
             Main.FileDir.Text = Folder
@@ -65,6 +65,16 @@ Public Class PlaybackTests
             Assert.Equal(1, DialogsClosedDuring(AddressOf Main.Ply.PerformClick))
             Assert.False(Main.PlayVideo.Enabled)
             Assert.False(Screen.Visible)
+
+            Main.TabControl1.SelectedTab = Main.TabPage1
+            Main.StpR.PerformClick()
+            Main.TabControl1.SelectedTab = Main.TabPage2
+            Main.Ply.PerformClick()
+            Main.TabControl1.SelectedTab = Main.TabPage1
+            Assert.Equal(1, DialogsClosedDuring(AddressOf Main.Rec.PerformClick))
+            Assert.False(Main.RecScreen.Enabled)
+            Main.TabControl1.SelectedTab = Main.TabPage2
+            Main.StpV.PerformClick()
         End Using
         Directory.Delete(Folder, True)
     End Sub

@@ -40,6 +40,25 @@ Public Class RecordTests
     End Sub
 
     <Fact>
+    Public Sub QuickSnapWhileRecordingLeavesTheFramesNumberedInTheirFolder()
+        Dim Folder As String = NewFolder()
+        Using Main As New Form1()
+            Main.Show()
+            Main.FileDir.Text = Folder
+            Main.Rec.PerformClick()
+            Assert.True(WaitFor(Function() Main.FileNum.Text = "1"))
+            Assert.Equal(1, DialogsClosedDuring(AddressOf Main.Button1.PerformClick))
+            Assert.True(WaitFor(Function() Main.FileNum.Text = "3"))
+            Main.StpR.PerformClick()
+
+            Assert.Matches("^\d{14}\.jpg$", Path.GetFileName(Assert.Single(Directory.GetFiles(Folder))))
+            Dim Frames As String = Assert.Single(Directory.GetDirectories(Folder))
+            Assert.Equal({"0.jpg", "1.jpg", "2.jpg"}, Directory.GetFiles(Frames).Select(AddressOf Path.GetFileName).OrderBy(Function(f) f))
+        End Using
+        Directory.Delete(Folder, True)
+    End Sub
+
+    <Fact>
     Public Sub SnapAndRecordSaveNothingBeforeAFolderIsChosen()
         Using Main As New Form1()
             Main.Show()
