@@ -20,7 +20,7 @@ Public Class Form1
         ' Text + 1 converts the text to a number and adds one, so the name is read first: frames
         ' start at 0.jpg. Non-numeric text in FileNum throws here.
         FileNum.Text = FileNum.Text + 1
-        ScreenBit.Save(DirectoryA & FilePath & FileType)
+        ScreenBit.Save(DirectoryA & FilePath & FileType, Imaging.ImageFormat.Jpeg)
         ScreenView.Dispose()
         ScreenBit.Dispose()
 
@@ -96,8 +96,7 @@ Public Class Form1
     End Sub
 
     Private Sub FileLocation_Click(sender As System.Object, e As System.EventArgs) Handles FileLocation.Click
-        FolderBrowserDialog1.ShowDialog()
-        FileDir.Text = FolderBrowserDialog1.SelectedPath + System.IO.Path.DirectorySeparatorChar
+        If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then FileDir.Text = FolderBrowserDialog1.SelectedPath + System.IO.Path.DirectorySeparatorChar
     End Sub
 
     Private Sub StpR_Click(sender As System.Object, e As System.EventArgs) Handles StpR.Click
@@ -138,8 +137,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
-        FolderBrowserDialog2.ShowDialog()
-        TextBox1.Text = FolderBrowserDialog2.SelectedPath + System.IO.Path.DirectorySeparatorChar
+        If FolderBrowserDialog2.ShowDialog() = DialogResult.OK Then TextBox1.Text = FolderBrowserDialog2.SelectedPath + System.IO.Path.DirectorySeparatorChar
     End Sub
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
@@ -163,7 +161,7 @@ Public Class Form1
 
             ' Recording and playback number their frames with FileNum; a snapshot counts only while neither runs.
             If RecScreen.Enabled = False And PlayVideo.Enabled = False Then FileNum.Text = FileNum.Text + 1
-            ScreenBit.Save(SnapDirectory & FilePath & FileType)
+            ScreenBit.Save(SnapDirectory & FilePath & FileType, Imaging.ImageFormat.Jpeg)
             MessageBox.Show("Captured Image!")
 
 

@@ -7,7 +7,7 @@ Public Class PlaybackTests
         End Get
     End Property
 
-    ' A folder of frames 0.jpg, 1.jpg, ... in the given colours, saved as Record saves them.
+    ' A folder of frames 0.jpg, 1.jpg, ... in the given colours, kept exact as PNG data.
     Private Shared Function FramesIn(ParamArray Colours As Color()) As String
         Dim Folder As String = NewFolder()
         For Frame As Integer = 0 To Colours.Length - 1

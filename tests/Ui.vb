@@ -11,12 +11,13 @@ Friend Module Ui
         Return Done()
     End Function
 
-    ' Runs Work and closes every modal dialog that opens meanwhile; returns how many were closed.
+    ' Runs Work and answers OK to every modal dialog that opens meanwhile; returns how many were answered.
     Friend Function DialogsClosedDuring(Work As Action) As Integer
         Dim Closed As Integer = 0
         Using Closer As New Timer With {.Interval = 100}
             AddHandler Closer.Tick, Sub()
                                         For Each Dialog As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
+                                            Dialog.DialogResult = DialogResult.OK
                                             Dialog.Close()
                                             Closed += 1
                                         Next
