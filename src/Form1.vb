@@ -2,8 +2,6 @@ Public Class Form1
 
     Dim DirectoryA As String
     Private Sub RecScreen_Tick(sender As System.Object, e As System.EventArgs) Handles RecScreen.Tick
-        Dim Left As Integer = SystemInformation.VirtualScreen.Left
-        Dim Top As Integer = SystemInformation.VirtualScreen.Top
         Dim Height As Integer = SystemInformation.VirtualScreen.Height
         Dim Width As Integer = SystemInformation.VirtualScreen.Width
         Dim ScreenBit As New Bitmap(Width, Height)
@@ -141,8 +139,6 @@ Public Class Form1
     End Sub
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
-        Dim Left As Integer = SystemInformation.VirtualScreen.Left
-        Dim Top As Integer = SystemInformation.VirtualScreen.Top
         Dim Height As Integer = SystemInformation.VirtualScreen.Height
         Dim Width As Integer = SystemInformation.VirtualScreen.Width
         Dim ScreenBit As New Bitmap(Width, Height)
