@@ -1,6 +1,6 @@
 Public Class Form1
 
-    Dim DirectoryA As String
+    Dim RecordingDirectory As String
     Private Sub RecScreen_Tick(sender As System.Object, e As System.EventArgs) Handles RecScreen.Tick
         Dim Height As Integer = SystemInformation.VirtualScreen.Height
         Dim Width As Integer = SystemInformation.VirtualScreen.Width
@@ -12,13 +12,13 @@ Public Class Form1
         ' 0,0 captures every monitor into one bitmap.
         ScreenView.CopyFromScreen(SystemInformation.VirtualScreen.Left, SystemInformation.VirtualScreen.Top, 0, 0, ScreenBit.Size)
 
-        Dim FilePath As String = FileNum.Text
+        Dim FileName As String = FileNum.Text
         Dim FileType As String = ".jpg"
 
         ' Text + 1 converts the text to a number and adds one, so the name is read first: frames
         ' start at 0.jpg. Non-numeric text in FileNum throws here.
         FileNum.Text = FileNum.Text + 1
-        ScreenBit.Save(DirectoryA & FilePath & FileType, Imaging.ImageFormat.Jpeg)
+        ScreenBit.Save(RecordingDirectory & FileName & FileType, Imaging.ImageFormat.Jpeg)
         ScreenView.Dispose()
         ScreenBit.Dispose()
 
@@ -54,9 +54,9 @@ Public Class Form1
         Else
             ' The trailing separator is required because frame names are appended directly.
             ' Example: /home/me/Rec/20240101120000/0.jpg.
-            DirectoryA = FileDir.Text + DateTime.Now.ToString("yyyyMMddHHmmss") + System.IO.Path.DirectorySeparatorChar
-            If System.IO.Directory.Exists(DirectoryA) = False Then
-                System.IO.Directory.CreateDirectory(DirectoryA)
+            RecordingDirectory = FileDir.Text + DateTime.Now.ToString("yyyyMMddHHmmss") + System.IO.Path.DirectorySeparatorChar
+            If System.IO.Directory.Exists(RecordingDirectory) = False Then
+                System.IO.Directory.CreateDirectory(RecordingDirectory)
             End If
 
             RecScreen.Enabled = True
@@ -152,12 +152,12 @@ Public Class Form1
         Else
             Dim SnapDirectory As String = FileDir.Text
             ' Snapshots taken within the same second get the same name.
-            Dim FilePath As String = DateTime.Now.ToString("yyyyMMddHHmmss")
+            Dim FileName As String = DateTime.Now.ToString("yyyyMMddHHmmss")
             Dim FileType As String = ".jpg"
 
             ' Recording and playback number their frames with FileNum; a snapshot counts only while neither runs.
             If RecScreen.Enabled = False And PlayVideo.Enabled = False Then FileNum.Text = FileNum.Text + 1
-            ScreenBit.Save(SnapDirectory & FilePath & FileType, Imaging.ImageFormat.Jpeg)
+            ScreenBit.Save(SnapDirectory & FileName & FileType, Imaging.ImageFormat.Jpeg)
             MessageBox.Show("Captured Image!")
 
 
